@@ -1,5 +1,7 @@
 Public Class Form1
 
+    Dim nums, htmlbefore, htmlafter, htmltop, htmlbottom As String, Counter As Integer
+
     ''' <summary>
     ''' Fills TextBox1 with a ready-made list for the chosen topic, replacing whatever the user had
     ''' typed. Each If compares against the exact item text in the designer, so renaming an item
