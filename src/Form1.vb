@@ -362,7 +362,7 @@ Public Class Form1
         End If
 
         'This redefines "nums" in case the user makes a custom list. If they do, "nums" was not defined yet.
-        nums = TextBox1.Text
+        nums = TextBox1.Text.Replace(vbNewLine, vbLf).Replace(vbLf, vbNewLine)
 
         'This records which ListBox selection was used. In the event that the user changed the selection, this will remember it.
         Dim CurrentListSelection As String
@@ -563,7 +563,7 @@ Public Class Form1
             Case Else '"Alphabetical Order"
 
                 'Variable definitions
-                nums = TextBox1.Text
+                nums = TextBox1.Text.Replace(vbNewLine, vbLf).Replace(vbLf, vbNewLine)
                 Dim figure As Integer = 0
                 ' figure2 counts the stored lines and is also the index of the last one, because
                 ' it is incremented before each store.

@@ -119,13 +119,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub GenerateListSkipsBlankLinesAndBuildsOwnOptions()
+    Public Sub GenerateListSkipsBlankLinesAndSplitsBareLineFeeds()
         Dim list = Find(Of TextBox)("TextBox1")
         Choose("ListBox1", "Select List (With Values)")
         list.Text = "a" & vbNewLine & vbNewLine & "b" & vbNewLine & vbNewLine & vbNewLine & "c" & vbNewLine
         Assert.Equal("<select name=""""> " & vbNewLine & "<option value=""a"">a</option>" & vbNewLine &
                      "<option value=""b"">b</option>" & vbNewLine & "<option value=""c"">c</option>" & vbNewLine &
                      "</select>", Generate())
+        Choose("ListBox1", "Unordered List (Bulleted)")
+        list.Text = "b" & vbLf & "a"
+        Assert.Equal("<ul>" & vbNewLine & "<li>b</li>" & vbNewLine & "<li>a</li>" & vbNewLine & "</ul>", Generate())
     End Sub
 
     <Fact>
@@ -158,6 +161,9 @@ Public Class Form1Tests
         Assert.Equal("a b" & vbNewLine & "b c" & vbNewLine, list.Text)
         Choose("ComboBox2", "Capitalize All Words")
         Assert.Equal("A B" & vbNewLine & "B C" & vbNewLine, list.Text)
+        list.Text = "b" & vbLf & "a"
+        Choose("ComboBox2", "Alphabetical Order")
+        Assert.Equal("a" & vbNewLine & "b" & vbNewLine, list.Text)
     End Sub
 
     <Fact>
