@@ -272,7 +272,7 @@ Public Class Form1
             names = names & "Congo, Republic of the" & vbNewLine & "Costa Rica" & vbNewLine & "Cote d'Ivoire" & vbNewLine
             names = names & "Croatia" & vbNewLine & "Cuba" & vbNewLine & "Curacao" & vbNewLine & "Cyprus" & vbNewLine
             names = names & "Czech Republic" & vbNewLine & "Denmark" & vbNewLine & "Djibouti" & vbNewLine & "Dominica" & vbNewLine
-            names = names & "Dominican Republic" & vbNewLine & "East Timor" & vbNewLine & "Ecuador" & vbNewLine & "Egypt" & vbNewLine
+            names = names & "Dominican Republic" & vbNewLine & "Ecuador" & vbNewLine & "Egypt" & vbNewLine
             names = names & "El Salvador" & vbNewLine & "Equatorial Guinea" & vbNewLine & "Eritrea" & vbNewLine & "Estonia" & vbNewLine
             names = names & "Ethiopia" & vbNewLine & "Fiji" & vbNewLine & "Finland" & vbNewLine & "France" & vbNewLine & "Gabon" & vbNewLine
             names = names & "Gambia, The" & vbNewLine & "Georgia" & vbNewLine & "Germany" & vbNewLine & "Ghana" & vbNewLine
@@ -292,7 +292,7 @@ Public Class Form1
             names = names & "Monaco" & vbNewLine & "Mongolia" & vbNewLine & "Montenegro" & vbNewLine & "Morocco" & vbNewLine
             names = names & "Mozambique" & vbNewLine & "Namibia" & vbNewLine & "Nauru" & vbNewLine & "Nepal" & vbNewLine
             names = names & "Netherlands" & vbNewLine & "Netherlands Antilles" & vbNewLine & "New Zealand" & vbNewLine
-            names = names & "Nicaragua" & vbNewLine & "Niger" & vbNewLine & "Nigeria" & vbNewLine & "North Korea" & vbNewLine
+            names = names & "Nicaragua" & vbNewLine & "Niger" & vbNewLine & "Nigeria" & vbNewLine
             names = names & "Norway" & vbNewLine & "Oman" & vbNewLine & "Pakistan" & vbNewLine & "Palau" & vbNewLine
             names = names & "Palestinian Territories" & vbNewLine & "Panama" & vbNewLine & "Papua New Guinea" & vbNewLine
             names = names & "Paraguay" & vbNewLine & "Peru" & vbNewLine & "Philippines" & vbNewLine & "Poland" & vbNewLine
@@ -302,7 +302,7 @@ Public Class Form1
             names = names & "Sao Tome and Principe" & vbNewLine & "Saudi Arabia" & vbNewLine & "Senegal" & vbNewLine
             names = names & "Serbia" & vbNewLine & "Seychelles" & vbNewLine & "Sierra Leone" & vbNewLine & "Singapore" & vbNewLine
             names = names & "Sint Maarten" & vbNewLine & "Slovakia" & vbNewLine & "Slovenia" & vbNewLine & "Solomon Islands" & vbNewLine
-            names = names & "Somalia" & vbNewLine & "South Africa" & vbNewLine & "South Korea" & vbNewLine & "South Sudan" & vbNewLine
+            names = names & "Somalia" & vbNewLine & "South Africa" & vbNewLine & "South Sudan" & vbNewLine
             names = names & "Spain" & vbNewLine & "Sri Lanka" & vbNewLine & "Sudan" & vbNewLine & "Suriname" & vbNewLine
             names = names & "Swaziland" & vbNewLine & "Sweden" & vbNewLine & "Switzerland" & vbNewLine & "Syria" & vbNewLine
             names = names & "Taiwan" & vbNewLine & "Tajikistan" & vbNewLine & "Tanzania" & vbNewLine & "Thailand" & vbNewLine

@@ -84,6 +84,10 @@ Public Class Form1Tests
         Assert.Equal(151, celsius.Length)
         Assert.Equal("100&deg;C", celsius(0))
         Assert.Equal("-50&deg;C", celsius(150))
+        Choose("ComboBox1", "Countries")
+        Dim countries = Split(list.Text, vbNewLine)
+        Assert.Contains("Korea, North", countries)
+        Assert.Empty(countries.Intersect({"North Korea", "South Korea", "East Timor"}))
     End Sub
 
     <Fact>
