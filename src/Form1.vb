@@ -380,10 +380,12 @@ Public Class Form1
         ' Each line break becomes the two-character separator "^^". For example, "a" & vbNewLine &
         ' vbNewLine & "b" & vbNewLine becomes "a^^^^b^^".
         templist1 = templist1.Replace(vbNewLine, "^^")
-        ' The six-mark run must be replaced before the four-mark run. Done the other way, three
-        ' line breaks in a row would leave "^^^^" and produce an empty entry.
+        ' The six-mark run is replaced first, then the four-mark run until none is left, so any
+        ' number of line breaks in a row becomes one separator and no empty entry is produced.
         templist1 = templist1.Replace("^^^^^^", "^^")
-        templist1 = templist1.Replace("^^^^", "^^")
+        Do While templist1.IndexOf("^^^^") <> -1
+            templist1 = templist1.Replace("^^^^", "^^")
+        Loop
 
         Do While figure = 0
 

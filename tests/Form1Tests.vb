@@ -133,6 +133,8 @@ Public Class Form1Tests
         Choose("ListBox1", "Unordered List (Bulleted)")
         list.Text = "b" & vbLf & "a"
         Assert.Equal("<ul>" & vbNewLine & "<li>b</li>" & vbNewLine & "<li>a</li>" & vbNewLine & "</ul>", Generate())
+        list.Text = "b" & Replace(Space(5), " ", vbNewLine) & "a"
+        Assert.Equal("<ul>" & vbNewLine & "<li>b</li>" & vbNewLine & "<li>a</li>" & vbNewLine & "</ul>", Generate())
     End Sub
 
     <Fact>
