@@ -338,25 +338,22 @@ Public Class Form1
         End If
 
         'Confirmation - Preceding Text can't contain "^" because "^" is used for a script.
-        Dim ts As String = TextBox2.Text
         ' Every "^" in the finished output is removed at the end, including any typed into the
         ' preceding or following text. That is why all three boxes reject it rather than let it
         ' disappear silently.
-        If ts.IndexOf("^") <> -1 Then
+        If TextBox2.Text.IndexOf("^") <> -1 Then
             MessageBox.Show("Your 'preceding' text cannot contain this character: ^")
             Exit Sub
         End If
 
         'Confirmation - Following Text can't contain "^" because "^" is used for a script.
-        ts = TextBox3.Text
-        If ts.IndexOf("^") <> -1 Then
+        If TextBox3.Text.IndexOf("^") <> -1 Then
             MessageBox.Show("Your 'following' text cannot contain this character: ^")
             Exit Sub
         End If
 
         'Confirmation - The text list can't contain "^" because "^" is used for a script.
-        ts = TextBox1.Text
-        If ts.IndexOf("^") <> -1 Then
+        If TextBox1.Text.IndexOf("^") <> -1 Then
             MessageBox.Show("Your 'plain text' cannot contain this character: ^")
             Exit Sub
         End If
@@ -540,8 +537,7 @@ Public Class Form1
         End If
 
         'Confirmation - Plain Text List - cannot contain "^"
-        Dim ts As String = TextBox1.Text
-        If ts.IndexOf("^") <> -1 Then
+        If TextBox1.Text.IndexOf("^") <> -1 Then
             MessageBox.Show("Your 'plain text' cannot contain this character: ^")
             Exit Sub
         End If
@@ -573,7 +569,6 @@ Public Class Form1
                 Dim i As Integer
                 Dim customcode As String
                 Dim templist As String
-                Dim templist1 As String
                 ' Slot 0 is never filled, so at most 99,999 lines fit. A longer list fails at the
                 ' store into code.
                 Dim code(99999) As String ' 100k indexes in the array should be enough
@@ -581,10 +576,8 @@ Public Class Form1
                 templist = nums
                 ' Two line breaks in a row mean there is a blank line. A single trailing line
                 ' break does not match.
-                templist1 = "" & vbNewLine & "" & vbNewLine
-
                 'Confirmation - Plain Text List - cannot contain blank lines (a trailing carriage return is okay)
-                If templist.IndexOf(templist1) <> -1 Then
+                If templist.IndexOf(vbNewLine & vbNewLine) <> -1 Then
                     MessageBox.Show("Please remove blank lines from the text list!")
                     Exit Select
                 End If
