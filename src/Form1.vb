@@ -365,8 +365,8 @@ Public Class Form1
         Dim CurrentListSelection As String
         CurrentListSelection = ListBox1.Text
 
-        Dim figure As Integer = 0
-        Dim customcode As String
+        Dim done As Integer = 0
+        Dim entry As String
         ' The added line break gives the last line a separator after it. If the text already ends
         ' with a line break, the doubled separator is collapsed below.
         Dim templist1 As String = nums & vbNewLine
@@ -384,18 +384,18 @@ Public Class Form1
             templist1 = templist1.Replace("^^^^", "^^")
         Loop
 
-        Do While figure = 0
+        Do While done = 0
 
             ' No separator left means every line has been used. The single "^" that remains at
             ' this point is dropped.
             If templist1.IndexOf("^^") = -1 Then
                 endresult1 = endresult1 & htmlbottom
-                figure = 1
+                done = 1
                 Exit Do
             End If
             ' Every entry after the first begins with one "^", because the Mid call below keeps
             ' the second mark of the separator. The final Replace strips it from the output.
-            customcode = templist1.Substring(0, templist1.IndexOf("^^"))
+            entry = templist1.Substring(0, templist1.IndexOf("^^"))
             ' IndexOf is zero-based and Mid is one-based, so the remainder starts at the second
             ' "^". For example, "a^^b^^" leaves "^b^^", and the next entry read is "^b".
             templist1 = Mid(templist1, templist1.IndexOf("^^") + 2)
@@ -404,13 +404,13 @@ Public Class Form1
                 Case "Select List (With Values)"
                     ' This type builds its own option with the line as both value and text. The
                     ' htmlbefore set for it is only shown in TextBox2 and is not used here.
-                    endresult1 = endresult1 & "<option value=""" & customcode & """>" & customcode & "</option>" & vbNewLine
+                    endresult1 = endresult1 & "<option value=""" & entry & """>" & entry & "</option>" & vbNewLine
                 Case "CUSTOM LIST"
-                    endresult1 = endresult1 & TextBox2.Text & customcode & TextBox3.Text & vbNewLine
+                    endresult1 = endresult1 & TextBox2.Text & entry & TextBox3.Text & vbNewLine
                 Case Else
                     ' The preset types use the htmlbefore and htmlafter fields, not TextBox2 and
                     ' TextBox3. Those boxes are read-only for these types, so the two match.
-                    endresult1 = endresult1 & htmlbefore & customcode & htmlafter
+                    endresult1 = endresult1 & htmlbefore & entry & htmlafter
             End Select
 
         Loop
@@ -528,7 +528,7 @@ Public Class Form1
     ''' <summary>
     ''' Changes TextBox1 in place. Every choice except the three case changes sorts the lines.
     ''' </summary>
-    Private Sub ComboBox2_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
+    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
 
         'Confirmation - Plain Text List
         If String.IsNullOrWhiteSpace(TextBox1.Text) Then
@@ -562,16 +562,16 @@ Public Class Form1
 
                 'Variable definitions
                 nums = TextBox1.Text.Replace(vbNewLine, vbLf).Replace(vbLf, vbNewLine)
-                Dim figure As Integer = 0
-                ' figure2 counts the stored lines and is also the index of the last one, because
+                Dim done As Integer = 0
+                ' lineCount counts the stored lines and is also the index of the last one, because
                 ' it is incremented before each store.
-                Dim figure2 As Integer = 0
+                Dim lineCount As Integer = 0
                 Dim i As Integer
-                Dim customcode As String
+                Dim entry As String
                 Dim templist As String
                 ' Slot 0 is never filled, so at most 99,999 lines fit. A longer list fails at the
-                ' store into code.
-                Dim code(99999) As String ' 100k indexes in the array should be enough
+                ' store into lines.
+                Dim lines(99999) As String ' 100k indexes in the array should be enough
                 Dim endresult As String
                 templist = nums
                 ' Two line breaks in a row mean there is a blank line. A single trailing line
@@ -589,31 +589,31 @@ Public Class Form1
                 ' label, and this step makes it "a^^b^^" so no empty entry is read.
                 templist = templist.Replace("^^^^", "^^") ' if there are too many labels, remove extras
                 'If user does not make list alphabetical before hand, put each line into an array
-                Do While figure = 0
+                Do While done = 0
                     If templist.IndexOf("^^") = -1 Then
-                        figure = 1
+                        done = 1
                         Exit Do
                     End If
-                    customcode = templist.Substring(0, templist.IndexOf("^^"))
+                    entry = templist.Substring(0, templist.IndexOf("^^"))
                     ' Here the offset is 3, not 2 as in Button1_Click, so the remainder starts
                     ' right after both marks. For example, "a^^b^^" leaves "b^^".
                     templist = Mid(templist, templist.IndexOf("^^") + 3)
                     ' Trim removes leading spaces from the next line. Spaces at the end of a line
                     ' before its separator are kept.
                     templist = Trim(templist)
-                    figure2 = figure2 + 1
-                    code(figure2) = customcode
+                    lineCount = lineCount + 1
+                    lines(lineCount) = entry
                 Loop
-                ' After this the array runs from 0 to figure2, and slot 0 is still Nothing.
-                ReDim Preserve code(figure2) ' Clears the excess space in the array
+                ' After this the array runs from 0 to lineCount, and slot 0 is still Nothing.
+                ReDim Preserve lines(lineCount) ' Clears the excess space in the array
                 ' The default string comparison sorts Nothing before every string, so the empty
-                ' slot stays at index 0 and the lines stay in 1 to figure2.
-                Array.Sort(code) ' Alphabetizes the array
+                ' slot stays at index 0 and the lines stay in 1 to lineCount.
+                Array.Sort(lines) ' Alphabetizes the array
                 endresult = "" ' Re-create the list with alphabetic values
-                For i = 1 To figure2 ' For each Value in the array...
+                For i = 1 To lineCount ' For each Value in the array...
                     ' Every line, including the last, gets a line break. Button1_Click collapses
                     ' that trailing break, so it adds no empty entry.
-                    endresult = endresult & code(i) & vbNewLine
+                    endresult = endresult & lines(i) & vbNewLine
                 Next i
                 TextBox1.Text = endresult
 
