@@ -377,9 +377,8 @@ Public Class Form1
         ' Each line break becomes the two-character separator "^^". For example, "a" & vbNewLine &
         ' vbNewLine & "b" & vbNewLine becomes "a^^^^b^^".
         templist1 = templist1.Replace(vbNewLine, "^^")
-        ' The six-mark run is replaced first, then the four-mark run until none is left, so any
-        ' number of line breaks in a row becomes one separator and no empty entry is produced.
-        templist1 = templist1.Replace("^^^^^^", "^^")
+        ' The four-mark run is replaced until none is left, so any number of line breaks in a row
+        ' becomes one separator and no empty entry is produced.
         Do While templist1.IndexOf("^^^^") <> -1
             templist1 = templist1.Replace("^^^^", "^^")
         Loop
